@@ -1,0 +1,271 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
+        Me.lblRemainingMoreTime = New System.Windows.Forms.Label()
+        Me.lblRemainingSkips = New System.Windows.Forms.Label()
+        Me.lblTimeHeading = New System.Windows.Forms.Label()
+        Me.lblLiveCount = New System.Windows.Forms.Label()
+        Me.tmrTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.lblLives = New System.Windows.Forms.Label()
+        Me.picSkip = New System.Windows.Forms.PictureBox()
+        Me.picMoreTime = New System.Windows.Forms.PictureBox()
+        Me.lblTime = New System.Windows.Forms.Label()
+        Me.pbTimer = New System.Windows.Forms.ProgressBar()
+        Me.btnAnswer3 = New System.Windows.Forms.Button()
+        Me.btnAnswer2 = New System.Windows.Forms.Button()
+        Me.btnAnswer1 = New System.Windows.Forms.Button()
+        Me.lblQuestionTxt = New System.Windows.Forms.Label()
+        Me.lblQuestionNo = New System.Windows.Forms.Label()
+        CType(Me.picSkip, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.picMoreTime, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'lblRemainingMoreTime
+        '
+        Me.lblRemainingMoreTime.BackColor = System.Drawing.Color.Transparent
+        Me.lblRemainingMoreTime.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblRemainingMoreTime.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblRemainingMoreTime.Location = New System.Drawing.Point(1488, 428)
+        Me.lblRemainingMoreTime.Margin = New System.Windows.Forms.Padding(6, 0, 6, 0)
+        Me.lblRemainingMoreTime.Name = "lblRemainingMoreTime"
+        Me.lblRemainingMoreTime.Size = New System.Drawing.Size(62, 50)
+        Me.lblRemainingMoreTime.TabIndex = 68
+        Me.lblRemainingMoreTime.Text = "0"
+        Me.lblRemainingMoreTime.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblRemainingSkips
+        '
+        Me.lblRemainingSkips.BackColor = System.Drawing.Color.Transparent
+        Me.lblRemainingSkips.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblRemainingSkips.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblRemainingSkips.Location = New System.Drawing.Point(1488, 170)
+        Me.lblRemainingSkips.Margin = New System.Windows.Forms.Padding(6, 0, 6, 0)
+        Me.lblRemainingSkips.Name = "lblRemainingSkips"
+        Me.lblRemainingSkips.Size = New System.Drawing.Size(62, 50)
+        Me.lblRemainingSkips.TabIndex = 67
+        Me.lblRemainingSkips.Text = "0"
+        Me.lblRemainingSkips.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'lblTimeHeading
+        '
+        Me.lblTimeHeading.AutoSize = True
+        Me.lblTimeHeading.BackColor = System.Drawing.Color.Transparent
+        Me.lblTimeHeading.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTimeHeading.Location = New System.Drawing.Point(1222, 12)
+        Me.lblTimeHeading.Margin = New System.Windows.Forms.Padding(6, 0, 6, 0)
+        Me.lblTimeHeading.Name = "lblTimeHeading"
+        Me.lblTimeHeading.Size = New System.Drawing.Size(262, 45)
+        Me.lblTimeHeading.TabIndex = 66
+        Me.lblTimeHeading.Text = "Remaining Time:"
+        '
+        'lblLiveCount
+        '
+        Me.lblLiveCount.BackColor = System.Drawing.Color.Transparent
+        Me.lblLiveCount.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblLiveCount.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLiveCount.Location = New System.Drawing.Point(1492, 59)
+        Me.lblLiveCount.Margin = New System.Windows.Forms.Padding(6, 0, 6, 0)
+        Me.lblLiveCount.Name = "lblLiveCount"
+        Me.lblLiveCount.Size = New System.Drawing.Size(58, 44)
+        Me.lblLiveCount.TabIndex = 65
+        Me.lblLiveCount.Text = " 1"
+        '
+        'tmrTimer
+        '
+        '
+        'lblLives
+        '
+        Me.lblLives.AutoSize = True
+        Me.lblLives.BackColor = System.Drawing.Color.Transparent
+        Me.lblLives.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblLives.Location = New System.Drawing.Point(1376, 61)
+        Me.lblLives.Margin = New System.Windows.Forms.Padding(6, 0, 6, 0)
+        Me.lblLives.Name = "lblLives"
+        Me.lblLives.Size = New System.Drawing.Size(107, 45)
+        Me.lblLives.TabIndex = 64
+        Me.lblLives.Text = "Lives:"
+        '
+        'picSkip
+        '
+        Me.picSkip.BackColor = System.Drawing.Color.Transparent
+        Me.picSkip.BackgroundImage = My.Resources.Resources.Skip_Question
+        Me.picSkip.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.picSkip.Enabled = False
+        Me.picSkip.Location = New System.Drawing.Point(1208, 170)
+        Me.picSkip.Margin = New System.Windows.Forms.Padding(6)
+        Me.picSkip.Name = "picSkip"
+        Me.picSkip.Size = New System.Drawing.Size(268, 181)
+        Me.picSkip.TabIndex = 63
+        Me.picSkip.TabStop = False
+        '
+        'picMoreTime
+        '
+        Me.picMoreTime.BackColor = System.Drawing.Color.Transparent
+        Me.picMoreTime.BackgroundImage = My.Resources.Resources.Add_More_Time_transparent
+        Me.picMoreTime.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.picMoreTime.Enabled = False
+        Me.picMoreTime.Location = New System.Drawing.Point(1208, 428)
+        Me.picMoreTime.Margin = New System.Windows.Forms.Padding(6)
+        Me.picMoreTime.Name = "picMoreTime"
+        Me.picMoreTime.Size = New System.Drawing.Size(268, 181)
+        Me.picMoreTime.TabIndex = 62
+        Me.picMoreTime.TabStop = False
+        '
+        'lblTime
+        '
+        Me.lblTime.BackColor = System.Drawing.Color.Transparent
+        Me.lblTime.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.lblTime.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTime.Location = New System.Drawing.Point(1492, 12)
+        Me.lblTime.Margin = New System.Windows.Forms.Padding(10, 0, 10, 0)
+        Me.lblTime.Name = "lblTime"
+        Me.lblTime.Size = New System.Drawing.Size(58, 48)
+        Me.lblTime.TabIndex = 61
+        Me.lblTime.Text = "15"
+        '
+        'pbTimer
+        '
+        Me.pbTimer.Location = New System.Drawing.Point(18, 707)
+        Me.pbTimer.Margin = New System.Windows.Forms.Padding(10)
+        Me.pbTimer.Maximum = 150
+        Me.pbTimer.Name = "pbTimer"
+        Me.pbTimer.Size = New System.Drawing.Size(1532, 73)
+        Me.pbTimer.TabIndex = 60
+        Me.pbTimer.Value = 150
+        '
+        'btnAnswer3
+        '
+        Me.btnAnswer3.BackColor = System.Drawing.Color.Transparent
+        Me.btnAnswer3.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.btnAnswer3.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAnswer3.Location = New System.Drawing.Point(18, 507)
+        Me.btnAnswer3.Margin = New System.Windows.Forms.Padding(10)
+        Me.btnAnswer3.Name = "btnAnswer3"
+        Me.btnAnswer3.Size = New System.Drawing.Size(1096, 181)
+        Me.btnAnswer3.TabIndex = 59
+        Me.btnAnswer3.Text = "11"
+        Me.btnAnswer3.UseVisualStyleBackColor = False
+        '
+        'btnAnswer2
+        '
+        Me.btnAnswer2.BackColor = System.Drawing.Color.Transparent
+        Me.btnAnswer2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.btnAnswer2.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAnswer2.Location = New System.Drawing.Point(18, 307)
+        Me.btnAnswer2.Margin = New System.Windows.Forms.Padding(10)
+        Me.btnAnswer2.Name = "btnAnswer2"
+        Me.btnAnswer2.Size = New System.Drawing.Size(1096, 181)
+        Me.btnAnswer2.TabIndex = 58
+        Me.btnAnswer2.Text = "Window"
+        Me.btnAnswer2.UseVisualStyleBackColor = False
+        '
+        'btnAnswer1
+        '
+        Me.btnAnswer1.BackColor = System.Drawing.Color.Transparent
+        Me.btnAnswer1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.btnAnswer1.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAnswer1.Location = New System.Drawing.Point(18, 107)
+        Me.btnAnswer1.Margin = New System.Windows.Forms.Padding(10)
+        Me.btnAnswer1.Name = "btnAnswer1"
+        Me.btnAnswer1.Size = New System.Drawing.Size(1096, 181)
+        Me.btnAnswer1.TabIndex = 57
+        Me.btnAnswer1.Text = "1"
+        Me.btnAnswer1.UseVisualStyleBackColor = False
+        '
+        'lblQuestionTxt
+        '
+        Me.lblQuestionTxt.BackColor = System.Drawing.Color.Transparent
+        Me.lblQuestionTxt.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblQuestionTxt.Location = New System.Drawing.Point(108, 12)
+        Me.lblQuestionTxt.Margin = New System.Windows.Forms.Padding(10, 0, 10, 0)
+        Me.lblQuestionTxt.Name = "lblQuestionTxt"
+        Me.lblQuestionTxt.Size = New System.Drawing.Size(1060, 96)
+        Me.lblQuestionTxt.TabIndex = 56
+        Me.lblQuestionTxt.Text = "What does 1 + 1 ="
+        '
+        'lblQuestionNo
+        '
+        Me.lblQuestionNo.AutoSize = True
+        Me.lblQuestionNo.BackColor = System.Drawing.Color.Transparent
+        Me.lblQuestionNo.Font = New System.Drawing.Font("Comic Sans MS", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblQuestionNo.Location = New System.Drawing.Point(18, 12)
+        Me.lblQuestionNo.Margin = New System.Windows.Forms.Padding(10, 0, 10, 0)
+        Me.lblQuestionNo.Name = "lblQuestionNo"
+        Me.lblQuestionNo.Size = New System.Drawing.Size(82, 45)
+        Me.lblQuestionNo.TabIndex = 55
+        Me.lblQuestionNo.Text = "Q.2"
+        '
+        'Form2
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(12.0!, 25.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImage = My.Resources.Resources.Title_Screen_bg
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ClientSize = New System.Drawing.Size(1568, 792)
+        Me.Controls.Add(Me.lblRemainingMoreTime)
+        Me.Controls.Add(Me.lblRemainingSkips)
+        Me.Controls.Add(Me.lblTimeHeading)
+        Me.Controls.Add(Me.lblLiveCount)
+        Me.Controls.Add(Me.lblLives)
+        Me.Controls.Add(Me.picSkip)
+        Me.Controls.Add(Me.picMoreTime)
+        Me.Controls.Add(Me.lblTime)
+        Me.Controls.Add(Me.pbTimer)
+        Me.Controls.Add(Me.btnAnswer3)
+        Me.Controls.Add(Me.btnAnswer2)
+        Me.Controls.Add(Me.btnAnswer1)
+        Me.Controls.Add(Me.lblQuestionTxt)
+        Me.Controls.Add(Me.lblQuestionNo)
+        Me.Cursor = System.Windows.Forms.Cursors.Cross
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "Form2"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Question 2"
+        Me.TransparencyKey = System.Drawing.Color.Transparent
+        CType(Me.picSkip, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.picMoreTime, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents lblRemainingMoreTime As System.Windows.Forms.Label
+    Friend WithEvents lblRemainingSkips As System.Windows.Forms.Label
+    Friend WithEvents lblTimeHeading As System.Windows.Forms.Label
+    Friend WithEvents lblLiveCount As System.Windows.Forms.Label
+    Friend WithEvents tmrTimer As System.Windows.Forms.Timer
+    Friend WithEvents lblLives As System.Windows.Forms.Label
+    Friend WithEvents picSkip As System.Windows.Forms.PictureBox
+    Friend WithEvents picMoreTime As System.Windows.Forms.PictureBox
+    Friend WithEvents lblTime As System.Windows.Forms.Label
+    Friend WithEvents pbTimer As System.Windows.Forms.ProgressBar
+    Friend WithEvents btnAnswer3 As System.Windows.Forms.Button
+    Friend WithEvents btnAnswer2 As System.Windows.Forms.Button
+    Friend WithEvents btnAnswer1 As System.Windows.Forms.Button
+    Friend WithEvents lblQuestionTxt As System.Windows.Forms.Label
+    Friend WithEvents lblQuestionNo As System.Windows.Forms.Label
+End Class
