@@ -44,14 +44,11 @@ Public Class Form3
 
     End Sub
 
-    ''' <summary>
-    ''' Label6 is not listed, so passing over it does not reset the pointer; only a click on it
-    ''' does.
-    ''' </summary>
     Private Sub wall_MouseEnter(sender As Object, e As EventArgs) Handles Label10.MouseEnter, _
                                                                           Label9.MouseEnter, _
                                                                           Label8.MouseEnter, _
                                                                           Label7.MouseEnter, _
+                                                                          Label6.MouseEnter, _
                                                                           Label5.MouseEnter, _
                                                                           Label4.MouseEnter, _
                                                                           Label3.MouseEnter, _
