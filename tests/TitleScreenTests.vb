@@ -14,6 +14,7 @@ Public Class TitleScreenTests
                     Threading.Thread.Sleep(500)
                 Next
                 Assert.True(found, "no new window titled ""IQ Integrated | Menu"" appeared")
+                Threading.Thread.Sleep(1000)
                 Assert.False(game.HasExited)
             Finally
                 If Not game.HasExited Then game.Kill()
