@@ -19,14 +19,15 @@ Public Class Form15
 
     ''' <summary>
     ''' Like MoveToStart, the offsets in Move2 to Move7 are relative to Panel1 and are turned into
-    ''' screen coordinates.
+    ''' screen coordinates. x is the middle of the checkpoint that each leads to (lblContinue2 for
+    ''' Move2, ... lblContinue7 for Move7), so the pointer lands in its column at any scale of the form.
     ''' </summary>
     Private Sub Move2()
         Dim x As Integer
         Dim y As Integer
         Dim point As Point
 
-        x = 150
+        x = lblContinue2.Left + lblContinue2.Width \ 2
         y = 350
         point = Panel1.Location
         point.Offset(x, y)
@@ -39,7 +40,7 @@ Public Class Form15
         Dim y As Integer
         Dim point As Point
 
-        x = 300
+        x = lblContinue3.Left + lblContinue3.Width \ 2
         y = 50
         point = Panel1.Location
         point.Offset(x, y)
@@ -52,7 +53,7 @@ Public Class Form15
         Dim y As Integer
         Dim point As Point
 
-        x = 400
+        x = lblContinue4.Left + lblContinue4.Width \ 2
         y = 350
         point = Panel1.Location
         point.Offset(x, y)
@@ -65,7 +66,7 @@ Public Class Form15
         Dim y As Integer
         Dim point As Point
 
-        x = 500
+        x = lblContinue5.Left + lblContinue5.Width \ 2
         y = 50
         point = Panel1.Location
         point.Offset(x, y)
@@ -78,7 +79,7 @@ Public Class Form15
         Dim y As Integer
         Dim point As Point
 
-        x = 600
+        x = lblContinue6.Left + lblContinue6.Width \ 2
         y = 350
         point = Panel1.Location
         point.Offset(x, y)
@@ -91,7 +92,7 @@ Public Class Form15
         Dim y As Integer
         Dim point As Point
 
-        x = 700
+        x = lblContinue7.Left + lblContinue7.Width \ 2
         y = 50
         point = Panel1.Location
         point.Offset(x, y)

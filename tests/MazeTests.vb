@@ -12,6 +12,17 @@ Public Class MazeTests
         Assert.Equal(StartOf(maze), Cursor.Position)
     End Sub
 
+    ''' <summary>The pointer stands within the checkpoint's horizontal span and on no visible wall.</summary>
+    Private Shared Sub AssertPointerInColumnOf(maze As Form, checkpoint As Control)
+        Dim pointer = Cursor.Position
+        Dim span = checkpoint.RectangleToScreen(checkpoint.ClientRectangle)
+        Assert.InRange(pointer.X, span.Left, span.Right - 1)
+        For n = 1 To 11
+            Dim wall = maze.Controls.Find("Label" & n, True).Single()
+            Assert.False(wall.Visible AndAlso wall.RectangleToScreen(wall.ClientRectangle).Contains(pointer), wall.Name & " is under the pointer")
+        Next
+    End Sub
+
     <Fact>
     Public Sub BeginnerMazeWallsSendBackAndTheSecondFinishOpensQuestion4()
         WriteCounts(0, 0, 1)
@@ -53,6 +64,7 @@ Public Class MazeTests
             Assert.False(maze.Controls.Find(checkpoints(i), True).Single().Visible)
             Assert.True(maze.Controls.Find(checkpoints(i + 1), True).Single().Visible)
             Assert.True(maze.Controls.Find("Label" & (i + 5), True).Single().Visible)
+            AssertPointerInColumnOf(maze, maze.Controls.Find(checkpoints(i + 1), True).Single())
         Next
         Assert.False(maze.lblFinish.Visible)
 
