@@ -19,6 +19,14 @@ Public Class Form3
 
         InitializeComponent()
 
+    End Sub
+
+    ''' <summary>
+    ''' The pointer is placed once the form is on screen, as only then does PointToScreen give the
+    ''' window's final place.
+    ''' </summary>
+    Private Sub Form3_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+
         MoveToStart()
 
     End Sub

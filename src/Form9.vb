@@ -18,6 +18,14 @@ Public Class Form9
 
         InitializeComponent()
 
+    End Sub
+
+    ''' <summary>
+    ''' The pointer is placed once the form is on screen, as only then does PointToScreen give the
+    ''' window's final place.
+    ''' </summary>
+    Private Sub Form9_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+
         MoveToStart()
 
     End Sub
