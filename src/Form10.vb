@@ -8,7 +8,7 @@ Public Class Form10
     ''' The files are opened by bare name, so they resolve against the current working directory and
     ''' must exist before this form loads.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form10_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim StreamReaderObject As IO.StreamReader
         StreamReaderObject = IO.File.OpenText("Lives.txt")
         lblLiveCount.Text = StreamReaderObject.ReadLine

@@ -5,7 +5,7 @@ Public Class Form11
     ''' is converted when an answer is clicked. Both pictures start disabled in the designer and are
     ''' enabled here only when their count is above zero.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form11_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Open lives.txt
         Dim sr As IO.StreamReader = IO.File.OpenText("Lives.txt")
         Dim strstudentdata As String

@@ -6,7 +6,7 @@ Imports System.IO
 ''' directory.
 ''' </summary>
 Public Class Form12
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form12_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim reader As StreamReader
 

@@ -4,7 +4,7 @@ Public Class Form13
     ''' Each file must exist and hold a number on its first line. The label text is converted to a
     ''' number in the comparisons below, so an empty or non-numeric line makes them throw.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form13_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'on load check the lives and skip values - diplay them
         Dim readLives2 As IO.StreamReader
         readLives2 = IO.File.OpenText("Lives.txt")

@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form14
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form14_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         'Opening TextFile containing Lives
         Dim objReader As StreamReader

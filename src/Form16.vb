@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form16
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'This will read the first line of the Lives file and display the integer read from the file
         Dim LviesCount As StreamReader
         ' The file name is relative, so it is looked up in the current working directory.

@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form17
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Form17_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Dim objReader As StreamReader
         Dim objReader1 As StreamReader

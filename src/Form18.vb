@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class Form18
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form18_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim LiveReader As IO.StreamReader
         ' The relative path resolves against the working directory, and OpenText throws if the
         ' file is not there.

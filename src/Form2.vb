@@ -6,7 +6,7 @@ Public Class Form2
     ''' Each file must exist and hold a number on its first line. OpenText throws if a file is
     ''' missing, and the comparisons below convert the label text to a number.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim SRLives As StreamReader
         SRLives = File.OpenText("Lives.txt")
         lblLiveCount.Text = SRLives.ReadLine

@@ -5,7 +5,7 @@
 Public Class Form4
 
     'form load
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form4_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         'read live amount and display
         Dim LivesAmount As IO.StreamReader = IO.File.OpenText("Lives.txt")
         lblLiveCount.Text = LivesAmount.ReadLine

@@ -5,7 +5,7 @@ Public Class Form5
     ''' Each file is read for its first line only. File.OpenText throws if the file is missing, so
     ''' these files must exist in the working directory.
     ''' </summary>
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form5_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Dim DataIn, DataIn2, DataIn3 As StreamReader
         DataIn = File.OpenText("Lives.txt")
         lblLiveCount.Text = DataIn.ReadLine

@@ -4,7 +4,7 @@ Public Class Form6
     ''' Reads the three stored counts. Each file must exist and its first line must hold a whole
     ''' number, since the labels are compared and later decremented as numbers.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '--Sets up the form when it loads in---
 
         Dim Extra_Live As IO.StreamReader = IO.File.OpenText("Lives.txt")

@@ -1,6 +1,6 @@
 Imports System.IO
 Public Class Form7
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim LifeFile, SkipFile, MoreTimeFile As StreamReader
         LifeFile = File.OpenText("Lives.txt")
         lblLiveCount.Text = LifeFile.ReadLine()

@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form8
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Relative file names resolve against the current working directory, so every form must
         ' run from the same one.
         Dim reader8 As StreamReader = File.OpenText("Lives.txt")
