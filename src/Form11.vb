@@ -8,20 +8,20 @@ Public Class Form11
     Private Sub Form11_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Open lives.txt
         Dim sr As IO.StreamReader = IO.File.OpenText("Lives.txt")
-        Dim strstudentdata As String
+        Dim strLives As String
         'Read the current amount of lives
-        strstudentdata = sr.ReadLine()
+        strLives = sr.ReadLine()
         'Display it on the label
-        lblLiveCount.Text = strstudentdata
+        lblLiveCount.Text = strLives
         'Close the stream reader
         sr.Close()
         'Open the file Skip.txt
         Dim sr1 As IO.StreamReader = IO.File.OpenText("Skip.txt")
-        Dim strstudentdata1 As String
+        Dim strSkips As String
         'Read the amount of skips 
-        strstudentdata1 = sr1.ReadLine()
+        strSkips = sr1.ReadLine()
         'Display it on the label
-        lblRemainingSkips.Text = strstudentdata1
+        lblRemainingSkips.Text = strSkips
         'Check if the number is greater than 0
         If CDbl(lblRemainingSkips.Text) > 0 Then
             'If you have more than 0 remaining skips, enable the picture box
@@ -35,11 +35,11 @@ Public Class Form11
 
         'Open the file MoreTime.txt
         Dim sr2 As IO.StreamReader = IO.File.OpenText("MoreTime.txt")
-        Dim strstudentdata2 As String
+        Dim strMoreTime As String
         'Read the amount of times you can get more time
-        strstudentdata2 = sr2.ReadLine()
+        strMoreTime = sr2.ReadLine()
         'Display it on the label
-        lblRemainingMoreTime.Text = strstudentdata2
+        lblRemainingMoreTime.Text = strMoreTime
         'Check if the number is greater than 0
         If CDbl(lblRemainingMoreTime.Text) > 0 Then
             'If you have more than 0 times, enable the picture box.

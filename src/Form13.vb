@@ -6,32 +6,32 @@ Public Class Form13
     ''' </summary>
     Private Sub Form13_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'on load check the lives and skip values - diplay them
-        Dim readLives2 As IO.StreamReader
-        readLives2 = IO.File.OpenText("Lives.txt")
-        lblLiveCount.Text = readLives2.ReadLine()
-        readLives2.Close()
+        Dim readLives As IO.StreamReader
+        readLives = IO.File.OpenText("Lives.txt")
+        lblLiveCount.Text = readLives.ReadLine()
+        readLives.Close()
 
-        Dim readSkip2 As IO.StreamReader
-        readSkip2 = IO.File.OpenText("Skip.txt")
-        lblRemainingSkips.Text = readSkip2.ReadLine()
+        Dim readSkip As IO.StreamReader
+        readSkip = IO.File.OpenText("Skip.txt")
+        lblRemainingSkips.Text = readSkip.ReadLine()
         'Check the skips value to see whether or not the user can use it.. enable the picturebox so it can be clicked
         If lblRemainingSkips.Text > 0 Then
             picSkip.Enabled = True
         Else
             picSkip.Enabled = False
         End If
-        readSkip2.Close()
+        readSkip.Close()
 
-        Dim readTime2 As IO.StreamReader
-        readTime2 = IO.File.OpenText("MoreTime.txt")
-        lblRemainingMoreTime.Text = readTime2.ReadLine()
+        Dim readTime As IO.StreamReader
+        readTime = IO.File.OpenText("MoreTime.txt")
+        lblRemainingMoreTime.Text = readTime.ReadLine()
         'Check the more time value to see whether or not the user can use it.. enable the picturebox so it can be clicked
         If lblRemainingMoreTime.Text > 0 Then
             picMoreTime.Enabled = True
         Else
             picMoreTime.Enabled = False
         End If
-        readTime2.Close()
+        readTime.Close()
 
         lblTime.Text = "15" 'Set the default timer value to be 15
         tmrTimer.Enabled = True

@@ -3,11 +3,11 @@ Public Class Form16
 
     Private Sub Form16_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'This will read the first line of the Lives file and display the integer read from the file
-        Dim LviesCount As StreamReader
+        Dim LivesCount As StreamReader
         ' The file name is relative, so it is looked up in the current working directory.
-        LviesCount = File.OpenText("Lives.txt")
-        lblLiveCount.Text = LviesCount.ReadLine
-        LviesCount.Close()
+        LivesCount = File.OpenText("Lives.txt")
+        lblLiveCount.Text = LivesCount.ReadLine
+        LivesCount.Close()
         'This will read the first line of the Skip file and display the integer read from the file
         Dim RemainingSkips As StreamReader
         RemainingSkips = File.OpenText("Skip.txt")

@@ -4,12 +4,12 @@ Public Class Form8
     Private Sub Form8_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Relative file names resolve against the current working directory, so every form must
         ' run from the same one.
-        Dim reader8 As StreamReader = File.OpenText("Lives.txt")
-        lblLiveCount.Text = reader8.ReadLine
-        reader8.Close()
+        Dim livesReader As StreamReader = File.OpenText("Lives.txt")
+        lblLiveCount.Text = livesReader.ReadLine
+        livesReader.Close()
 
-        Dim reader9 As StreamReader = File.OpenText("Skip.txt")
-        lblRemainingSkips.Text = reader9.ReadLine
+        Dim skipReader As StreamReader = File.OpenText("Skip.txt")
+        lblRemainingSkips.Text = skipReader.ReadLine
         ' The string from the file is converted to a number here, so a missing file, an empty file
         ' or a non-numeric first line throws instead of disabling the power-up.
         If lblRemainingSkips.Text > 0 Then
@@ -17,16 +17,16 @@ Public Class Form8
         Else
             picSkip.Enabled = False
         End If
-        reader9.Close()
+        skipReader.Close()
 
-        Dim reader10 As StreamReader = File.OpenText("MoreTime.txt")
-        lblRemainingMoreTime.Text = reader10.ReadLine
+        Dim moreTimeReader As StreamReader = File.OpenText("MoreTime.txt")
+        lblRemainingMoreTime.Text = moreTimeReader.ReadLine
         If lblRemainingMoreTime.Text > 0 Then
             picMoreTime.Enabled = True
         Else
             picMoreTime.Enabled = False
         End If
-        reader10.Close()
+        moreTimeReader.Close()
 
         lblTime.Text = "15"
         tmrTimer.Enabled = True
