@@ -2,16 +2,16 @@ Public Class Form3
 
     Private Sub MoveToStart()
 
-        Dim X As Point
+        Dim start As Point
 
-        X = Panel1.Location
+        start = Panel1.Location
 
         ' Panel1 sits at client (-3, 0), so the offset gives (47, 50). That is the first point
         ' past the left wall Label3 (x -3 to 46) and the top wall Label1 (y 0 to 49).
-        X.Offset(50, 50)
+        start.Offset(50, 50)
 
         ' Cursor.Position is in screen coordinates, so the client point must be converted first.
-        System.Windows.Forms.Cursor.Position = PointToScreen(X)
+        System.Windows.Forms.Cursor.Position = PointToScreen(start)
 
     End Sub
 

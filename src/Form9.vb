@@ -2,15 +2,15 @@ Public Class Form9
 
     Private Sub MoveToStart()
 
-        Dim X As Point
+        Dim start As Point
 
-        X = Panel1.Location
+        start = Panel1.Location
 
         ' Panel1 sits at client (-3, 0), so the offset gives (47, 50), just inside the left wall
         ' Label3 and the top wall Label1.
-        X.Offset(50, 50)
+        start.Offset(50, 50)
 
-        System.Windows.Forms.Cursor.Position = PointToScreen(X)
+        System.Windows.Forms.Cursor.Position = PointToScreen(start)
 
     End Sub
 
